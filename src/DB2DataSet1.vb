@@ -1,0 +1,4 @@
+Partial Class DB2DataSet1
+
+
+End Class

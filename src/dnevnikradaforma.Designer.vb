@@ -1,0 +1,78 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class dnevnikradaforma
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.dnevnikradapoidprojektaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DB2DataSet = New Support.DB2DataSet()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.dnevnikradapoidprojektaTableAdapter = New Support.DB2DataSetTableAdapters.dnevnikradapoidprojektaTableAdapter()
+        CType(Me.dnevnikradapoidprojektaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DB2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'dnevnikradapoidprojektaBindingSource
+        '
+        Me.dnevnikradapoidprojektaBindingSource.DataMember = "dnevnikradapoidprojekta"
+        Me.dnevnikradapoidprojektaBindingSource.DataSource = Me.DB2DataSet
+        '
+        'DB2DataSet
+        '
+        Me.DB2DataSet.DataSetName = "DB2DataSet"
+        Me.DB2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource2.Name = "DB2DataSet_dnevnikradapoidprojekta"
+        ReportDataSource2.Value = Me.dnevnikradapoidprojektaBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Support.dnevnikradareport.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(292, 273)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'dnevnikradapoidprojektaTableAdapter
+        '
+        Me.dnevnikradapoidprojektaTableAdapter.ClearBeforeFill = True
+        '
+        'dnevnikradaforma
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(292, 273)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "dnevnikradaforma"
+        Me.Text = "dnevnikradaforma"
+        CType(Me.dnevnikradapoidprojektaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DB2DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents dnevnikradapoidprojektaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DB2DataSet As Support.DB2DataSet
+    Friend WithEvents dnevnikradapoidprojektaTableAdapter As Support.DB2DataSetTableAdapters.dnevnikradapoidprojektaTableAdapter
+End Class

@@ -1,0 +1,17 @@
+Public Class Finsve
+
+    Private Sub OsnovnipodaciBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OsnovnipodaciBindingNavigatorSaveItem.Click
+        ' Commits the focused box's typed text to its row before saving.
+        Me.Validate()
+        Me.OsnovnipodaciBindingSource.EndEdit()
+        ' Saves both FIN and Osnovnipodaci; inserts run first, deletes last.
+        Me.TableAdapterManager.UpdateAll(Me.DB2DataSet)
+
+    End Sub
+
+    Private Sub Finsve_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.FINTableAdapter.Fill(Me.DB2DataSet.FIN)
+        Me.OsnovnipodaciTableAdapter.Fill(Me.DB2DataSet.Osnovnipodaci)
+
+    End Sub
+End Class
