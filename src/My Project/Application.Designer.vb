@@ -25,7 +25,11 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Support.loginstart
+            If My.Application.CommandLineArgs.Contains("aktivacija") Then
+                Me.MainForm = Global.Support.unoslicence
+            Else
+                Me.MainForm = Global.Support.loginstart
+            End If
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _

@@ -1,0 +1,96 @@
+Public Class detaljiprojekta
+
+    Private Sub detaljiprojekta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The lists the combo boxes choose from; the project itself is filled by sortdata.
+        Me.PartneriTableAdapter.Fill(Me.DB2DataSet.Partneri)
+        Me.VrsteprojektaTableAdapter.Fill(Me.DB2DataSet.Vrsteprojekta)
+        Me.VrsteobjektaTableAdapter.Fill(Me.DB2DataSet.Vrsteobjekta)
+        Me.PeriodiTableAdapter.Fill(Me.DB2DataSet.Periodi)
+        Me.StatusiugovoraTableAdapter.Fill(Me.DB2DataSet.Statusiugovora)
+        Me.DjelatniciTableAdapter.Fill(Me.DB2DataSet.Djelatnici)
+    End Sub
+
+    ''' <summary>
+    ''' Loads one project and its rows. The other project forms read the project from
+    ''' My.Settings.ajdiprojekta. An ID of 0 finds no project and leaves the form empty.
+    ''' </summary>
+    Public Sub sortdata(ByVal ID As Integer)
+        My.Settings.ajdiprojekta = CStr(ID)
+        Me.OsnovnipodaciTableAdapter.FillByID(Me.DB2DataSet.Osnovnipodaci, ID)
+        Me.FINTableAdapter.FillByProjektID(Me.DB2DataSet.FIN, ID)
+        Me.UGTableAdapter.FillByProjektID(Me.DB2DataSet.UG, ID)
+        Me.PrimljenepodlogeTableAdapter.FillByProjektID(Me.DB2DataSet.Primljenepodloge, ID)
+        Me.TroskovidjelatnikaTableAdapter.FillByProjektID(Me.DB2DataSet.Troskovidjelatnika, ID)
+        Me.TroskoviprojektaTableAdapter.FillByProjektID(Me.DB2DataSet.Troskoviprojekta, ID)
+        Me.DokumentacijaTableAdapter.FillByidprojekta(Me.DB2DataSet.dokumentacija, ID)
+        Me.DjelatnicinaprojektuTableAdapter.FillByidprojekta(Me.DB2DataSet.djelatnicinaprojektu, ID)
+        Me.Trosdjel2TableAdapter.FillByidprojekta(Me.DB2DataSet.trosdjel2, ID)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Validate()
+        Me.OsnovnipodaciBindingSource.EndEdit()
+        Me.FINBindingSource.EndEdit()
+        Me.UGBindingSource.EndEdit()
+        Me.PrimljenepodlogeBindingSource.EndEdit()
+        Me.TroskovidjelatnikaBindingSource.EndEdit()
+        Me.TroskoviprojektaBindingSource.EndEdit()
+        Me.DokumentacijaBindingSource.EndEdit()
+        Me.DjelatnicinaprojektuBindingSource.EndEdit()
+        Me.Trosdjel2BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.DB2DataSet)
+        Dim ost As New Snimljeno
+        ost.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim forma As New Form3
+        forma.Show()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim forma As New financijskireport
+        forma.Show()
+        forma.filterdata(CInt(My.Settings.ajdiprojekta))
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim forma As New ugovorniizvjestaj
+        forma.Show()
+        forma.filterdata(CInt(My.Settings.ajdiprojekta))
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim forma As New dnevnikradaforma
+        forma.Show()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim forma As New pregledradova
+        forma.Show()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ' docopis stores the chosen file with its description for this project.
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            My.Settings.docpath = OpenFileDialog1.FileName
+            Dim forma As New docopis
+            forma.Show()
+        End If
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Dim forma As New opcireport
+        forma.Show()
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Dim forma As New Finsve
+        forma.Show()
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Dim forma As New Form2
+        forma.Show()
+    End Sub
+End Class
