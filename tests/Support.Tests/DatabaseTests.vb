@@ -52,4 +52,51 @@ Public Class DatabaseTests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UpdateAndDeleteInATransactionTakeEffectOnlyWhenCommitted()
+        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".mdb")
+        Dim conn = CType(OleDb("OleDbConnection"), DbConnection)
+        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file
+        Try
+            conn.Open()
+            Command(conn, "INSERT INTO FIN (ProjektID, Iznos1) VALUES (?, ?)", 7, 10D).ExecuteNonQuery()
+            Command(conn, "INSERT INTO trosdjel2 (idprojekta, sati) VALUES (?, ?)", 7, 6).ExecuteNonQuery()
+            Dim da = CType(OleDb("OleDbDataAdapter"), DbDataAdapter)
+            da.UpdateCommand = Command(conn, "UPDATE FIN SET Iznos1 = ? WHERE (ID = ?)", Nothing, Nothing)
+            da.UpdateCommand.Parameters(0).SourceColumn = "Iznos1"
+            da.UpdateCommand.Parameters(1).SourceColumn = "ID"
+            da.UpdateCommand.Parameters(1).SourceVersion = DataRowVersion.Original
+            ' The generated TableAdapters' delete: a null test parameter (SourceColumnNullMapping) before the value.
+            da.DeleteCommand = Command(conn, "DELETE FROM trosdjel2 WHERE ((ID = ?) AND ((? = 1 AND opis IS NULL) OR (opis = ?)))", Nothing, Nothing, Nothing)
+            For Each p As DbParameter In da.DeleteCommand.Parameters
+                p.SourceColumn = If(p Is da.DeleteCommand.Parameters(0), "ID", "opis")
+                p.SourceVersion = DataRowVersion.Original
+            Next
+            da.DeleteCommand.Parameters(1).SourceColumnNullMapping = True
+            Dim save = Sub(commit As Boolean)
+                           Dim ds As New Support.DB2DataSet
+                           da.SelectCommand = Command(conn, "SELECT * FROM FIN")
+                           da.Fill(ds.FIN)
+                           da.SelectCommand = Command(conn, "SELECT * FROM trosdjel2")
+                           da.Fill(ds.trosdjel2)
+                           ds.FIN(0).Iznos1 = 15D
+                           ds.trosdjel2(0).Delete()
+                           Dim tx = conn.BeginTransaction()
+                           da.UpdateCommand.Transaction = tx
+                           da.DeleteCommand.Transaction = tx
+                           da.Update(ds.FIN)
+                           da.Update(ds.trosdjel2)
+                           If commit Then tx.Commit() Else tx.Rollback()
+                       End Sub
+            Dim state = Function() New Object() {Command(conn, "SELECT Iznos1 FROM FIN").ExecuteScalar(), Command(conn, "SELECT COUNT(*) FROM trosdjel2").ExecuteScalar()}
+            save(False)
+            Assert.Equal(New Object() {10D, 1L}, state())
+            save(True)
+            Assert.Equal(New Object() {15D, 0L}, state())
+        Finally
+            conn.Close()
+            IO.File.Delete(file)
+        End Try
+    End Sub
 End Class
