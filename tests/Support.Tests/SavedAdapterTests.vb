@@ -1,0 +1,152 @@
+Imports System.IO
+Imports System.Linq
+Imports Support.DB2DataSetTableAdapters
+
+Public Class SavedAdapterTests
+    Implements IDisposable
+
+    Private ReadOnly dbFile As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".mdb")
+
+    Public Sub New()
+        Support.My.Settings.Item("DB2ConnectionString") = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbFile
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(dbFile)
+    End Sub
+
+    ' noviug.vb's Load and Button1 sequence, through the adapters as it calls them.
+    Private Shared Function SaveProject(ByVal broj As String, ByVal vrsta As Integer) As Integer
+        Dim ds As New Support.DB2DataSet
+        Dim projekti As New OsnovnipodaciTableAdapter, fin As New FINTableAdapter, ug As New UGTableAdapter
+        Dim podloge As New PrimljenepodlogeTableAdapter, djelatnici As New TroskovidjelatnikaTableAdapter
+        Dim troskovi As New TroskoviprojektaTableAdapter
+        ug.Fill(ds.UG)
+        troskovi.Fill(ds.Troskoviprojekta)
+        djelatnici.Fill(ds.Troskovidjelatnika)
+        podloge.Fill(ds.Primljenepodloge)
+        fin.Fill(ds.FIN)
+        projekti.Fill(ds.Osnovnipodaci)
+        Dim row = ds.Osnovnipodaci.NewOsnovnipodaciRow()
+        row.Brojprojekta = broj
+        row.Vrstaprojekta = vrsta
+        ds.Osnovnipodaci.AddOsnovnipodaciRow(row)
+        projekti.Update(ds.Osnovnipodaci)
+        Dim ID As Integer = projekti.MAXID()
+        podloge.InsertIDPROJEKTA(ID)
+        djelatnici.InsertIDPROJEKTA(ID)
+        For i = 1 To 22
+            fin.Insert_IDSTRUKA(ID, i)
+            ug.InsertIDPROJEKTAstruka(ID, i)
+        Next
+        fin.Update(ds.FIN)
+        ug.Update(ds.UG)
+        podloge.Update(ds.Primljenepodloge)
+        djelatnici.Update(ds.Troskovidjelatnika)
+        troskovi.Update(ds.Troskoviprojekta)
+        Return ID
+    End Function
+
+    <Fact>
+    Public Sub NewProjectIsSavedWithItsFinUgAndProjectRows()
+        Dim first = SaveProject("P-1", 1)
+        Dim second = SaveProject("N-2", 2)
+        Assert.True(second > first)
+        Dim ds As New Support.DB2DataSet
+        Dim projekti As New OsnovnipodaciTableAdapter
+        Assert.Equal(2, projekti.ukupanbrojprojekata())
+        projekti.Fill_samoprojekte(ds.Osnovnipodaci)
+        Assert.Equal("P-1", ds.Osnovnipodaci.Single().Brojprojekta)
+        projekti.Fill_samonadzor(ds.Osnovnipodaci)
+        Assert.Equal(second, ds.Osnovnipodaci.Single().ID)
+        Call New FINTableAdapter().Fill(ds.FIN)
+        Call New UGTableAdapter().Fill(ds.UG)
+        Call New PrimljenepodlogeTableAdapter().Fill(ds.Primljenepodloge)
+        Call New TroskovidjelatnikaTableAdapter().Fill(ds.Troskovidjelatnika)
+        Assert.Equal(Enumerable.Range(1, 22), ds.FIN.Where(Function(r) r.ProjektID = second).Select(Function(r) r.Struka).OrderBy(Function(s) s))
+        Assert.Equal(Enumerable.Range(1, 22), ds.UG.Where(Function(r) r.ProjektID = second).Select(Function(r) r.Struka).OrderBy(Function(s) s))
+        Assert.Equal({first, second}, ds.Primljenepodloge.Select(Function(r) r.ProjektID).OrderBy(Function(p) p))
+        Assert.Equal({first, second}, ds.Troskovidjelatnika.Select(Function(r) r.ProjektID).OrderBy(Function(p) p))
+    End Sub
+
+    <Fact>
+    Public Sub FinEditsAreSavedAgainAndAgain()
+        ' The FIN update matches the stored row on ID and every original value, nulls included.
+        SaveProject("P-1", 1)
+        Dim ds As New Support.DB2DataSet
+        Dim fin As New FINTableAdapter
+        For Each iznos In {1234.56D, 99.5D}
+            fin.Fill(ds.FIN)
+            Dim row = ds.FIN.First(Function(r) r.Struka = 3)
+            row.Iznos1 = iznos
+            row.Obav2 = Not row.Obav2
+            row.Sit1 = If(row.IsSit1Null(), "prva", "druga")
+            Assert.Equal(1, fin.Update(ds.FIN))
+        Next
+        fin.Fill(ds.FIN)
+        Dim saved = ds.FIN.First(Function(r) r.Struka = 3)
+        Assert.Equal(99.5D, saved.Iznos1)
+        Assert.False(saved.Obav2)
+        Assert.Equal("druga", saved.Sit1)
+    End Sub
+
+    <Fact>
+    Public Sub LoginGivesThePasswordOfAKnownNameOnly()
+        Dim users As New korisniciTableAdapter
+        Assert.Equal("admin", users.login("admin"))
+        Assert.Null(users.login("fnvofdvfdovnofd"))
+    End Sub
+
+    <Fact>
+    Public Sub LicenceStatusStaysUnsetForUnknownAndStoredSerials()
+        Dim aplic As New aplicTableAdapter
+        Assert.False(aplic.status_po_broju("SERIAL-1").HasValue)
+        Assert.Equal(1, aplic.Insertlicence("SERIAL-1", "12345"))
+        Assert.False(aplic.status_po_broju("SERIAL-1").HasValue)
+        Dim ds As New Support.DB2DataSet
+        aplic.Fill(ds.aplic)
+        Assert.Equal({"SERIAL-1", "12345"}, {ds.aplic(0).Instbroj, ds.aplic(0).Instkey})
+    End Sub
+
+    <Fact>
+    Public Sub UpdateAllSavesAPartnerWithAContactThenDeletesBothAndRollsBackOnError()
+        Dim partneri As New PartneriTableAdapter, kontakti As New kontaktosobeTableAdapter
+        Dim manager As New TableAdapterManager With {.PartneriTableAdapter = partneri, .kontaktosobeTableAdapter = kontakti}
+        Dim ds As New Support.DB2DataSet
+        Dim partner = ds.Partneri.NewPartneriRow()
+        partner.Naziv = "Gradnja d.o.o."
+        partner.Županija = "Splitsko-dalmatinska"
+        ds.Partneri.AddPartneriRow(partner)
+        Dim contact = ds.kontaktosobe.NewkontaktosobeRow()
+        contact.idpartnera = partner.ID
+        contact.Imeiprezime = "Ana Anić"
+        ds.kontaktosobe.AddkontaktosobeRow(contact)
+        Assert.Equal(2, manager.UpdateAll(ds))
+        Assert.False(ds.HasChanges())
+
+        Dim saved As New Support.DB2DataSet
+        partneri.Fill(saved.Partneri)
+        kontakti.Fill(saved.kontaktosobe)
+        Assert.Equal("Splitsko-dalmatinska", saved.Partneri.Single().Županija)
+        Assert.Equal("Ana Anić", saved.kontaktosobe.Single().Imeiprezime)
+
+        ' A new partner and an edit of a row that is not stored: the edit fails, the insert is undone.
+        Dim stored = saved.Partneri.Single()
+        stored.ID = 999
+        stored.AcceptChanges()
+        stored.Naziv = "Nema"
+        Dim extra = saved.Partneri.NewPartneriRow()
+        extra.Naziv = "Novi"
+        saved.Partneri.AddPartneriRow(extra)
+        Assert.Throws(Of DBConcurrencyException)(Sub() manager.UpdateAll(saved))
+        partneri.Fill(saved.Partneri)
+        Assert.Equal({"Gradnja d.o.o."}, saved.Partneri.Select(Function(r) r.Naziv))
+
+        saved.kontaktosobe.Single().Delete()
+        saved.Partneri.Single().Delete()
+        Assert.Equal(2, manager.UpdateAll(saved))
+        partneri.Fill(saved.Partneri)
+        kontakti.Fill(saved.kontaktosobe)
+        Assert.Equal(0, saved.Partneri.Count + saved.kontaktosobe.Count)
+    End Sub
+End Class
