@@ -356,7 +356,7 @@ Namespace DB2DataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(2) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT ID, ProjektID, Djelatnik1, Djelatnik2, Djelatnik3, Djelatnik4, Djelatnik5" & _
@@ -374,6 +374,19 @@ Namespace DB2DataSetTableAdapters
             Me._commandCollection(1).CommandText = "INSERT INTO Troskovidjelatnika (ProjektID) VALUES (?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ProjektID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ProjektID", Global.System.Data.DataRowVersion.Current, False, Nothing))
+            Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(2).Connection = Me.Connection
+            Me._commandCollection(2).CommandText = "SELECT ID, ProjektID, Djelatnik1, Djelatnik2, Djelatnik3, Djelatnik4, Djelatnik5" & _
+                ", Djelatnik6, Djelatnik7, Djelatnik8, Djelatnik9, Djelatnik10, Djelatnik11, Djel" & _
+                "atnik12, Djelatnik13, Djelatnik14, Djelatnik15, Djelatnik16, Djelatnik17, Djelat" & _
+                "nik18, Djelatnik19, Djelatnik20, Iznos1, Iznos2, Iznos3, Iznos4, Iznos5, Iznos6," & _
+                " Iznos7, Iznos8, Iznos9, Iznos10, Iznos11, Iznos12, Iznos13, Iznos14, Iznos15, I" & _
+                "znos16, Iznos17, Iznos18, Iznos19, Iznos20, Ukupno, Brojdana1, Brojdana2, Brojda" & _
+                "na3, Brojdana4, Brojdana5, Brojdana6, Brojdana7, Brojdana8, Brojdana9, Brojdan10" & _
+                ", Brojdana11, Brojdana12, Brojdana13, Brojdana14, Brojdana15, Brojdana16, Brojda" & _
+                "na17, Brojdana18, Brojdana19, Brojdana20 FROM Troskovidjelatnika WHERE (ProjektID = ?)"
+            Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ProjektID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ProjektID", Global.System.Data.DataRowVersion.Current, False, Nothing))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -381,6 +394,23 @@ Namespace DB2DataSetTableAdapters
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
         Public Overloads Overridable Function Fill(ByVal dataTable As DB2DataSet.TroskovidjelatnikaDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByProjektID(ByVal dataTable As DB2DataSet.TroskovidjelatnikaDataTable, ByVal ProjektID As Global.System.Nullable(Of Integer)) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(2)
+            If (ProjektID.HasValue = true) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(ProjektID.Value,Integer)
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            End If
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
