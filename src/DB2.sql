@@ -104,7 +104,7 @@ CREATE TABLE korisnici (
     ID INTEGER PRIMARY KEY AUTOINCREMENT, Login TEXT, password TEXT
 );
 
-INSERT INTO korisnici (Login, password) VALUES ('admin', 'admin');
+INSERT INTO korisnici (Login, password) VALUES ('korisnik', 'korisnik');
 INSERT INTO verbaze (Field1) VALUES ('1.0');
 INSERT INTO Vrsteprojekta (ID, Vrstaprojekta) VALUES (1, 'Projektiranje'), (2, 'Nadzor');
 INSERT INTO Statusiugovora (ID, Status) VALUES (1, 'Aktivan'), (2, 'Završen');

@@ -29,7 +29,7 @@ Public Class DatabaseTests
             conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\DB2.mdb"
             conn.Open()
             Assert.True(File.Exists(Path.Combine(folder, "DB2.mdb")))
-            Assert.Equal(1L, Command(conn, "SELECT COUNT(*) FROM korisnici WHERE Login = ? AND password = ?", "admin", "admin").ExecuteScalar())
+            Assert.Equal(1L, Command(conn, "SELECT COUNT(*) FROM korisnici WHERE Login = ? AND password = ?", "korisnik", "korisnik").ExecuteScalar())
 
             Command(conn, "INSERT INTO trosdjel2 (idprojekta, datum, sati, opis) VALUES (?, ?, ?, ?)", 7, #12/15/2026#, 6, "nacrt").ExecuteNonQuery()
             Command(conn, "INSERT INTO FIN (ProjektID, Iznos1, Obav1, Sit1) VALUES (?, ?, ?, ?)", 7, 1234.56D, True, DBNull.Value).ExecuteNonQuery()

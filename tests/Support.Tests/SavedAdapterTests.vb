@@ -93,7 +93,7 @@ Public Class SavedAdapterTests
     <Fact>
     Public Sub LoginGivesThePasswordOfAKnownNameOnly()
         Dim users As New korisniciTableAdapter
-        Assert.Equal("admin", users.login("admin"))
+        Assert.Equal("korisnik", users.login("korisnik"))
         Assert.Null(users.login("fnvofdvfdovnofd"))
     End Sub
 
