@@ -25,6 +25,16 @@ Public Class detaljiprojekta
         Me.DokumentacijaTableAdapter.FillByidprojekta(Me.DB2DataSet.dokumentacija, ID)
         Me.DjelatnicinaprojektuTableAdapter.FillByidprojekta(Me.DB2DataSet.djelatnicinaprojektu, ID)
         Me.Trosdjel2TableAdapter.FillByidprojekta(Me.DB2DataSet.trosdjel2, ID)
+        ' Mono drops a relation it cannot resolve while the parent list is empty, and a grid takes
+        ' its columns when it is bound, so the grids are bound through the relations again now.
+        Dim tablice As DataGridView() = {FINDataGridView, UGDataGridView, PrimljenepodlogeDataGridView, TroskovidjelatnikaDataGridView, TroskoviprojektaDataGridView, DokumentacijaDataGridView, DjelatnicinaprojektuDataGridView, Trosdjel2DataGridView}
+        Dim relacije As String() = {"Osnovnipodaci_FIN", "Osnovnipodaci_UG", "Osnovnipodaci_Primljenepodloge", "Osnovnipodaci_Troskovidjelatnika", "Osnovnipodaci_Troskoviprojekta", "Osnovnipodaci_dokumentacija", "Osnovnipodaci_djelatnicinaprojektu", "Osnovnipodaci_trosdjel2"}
+        For i As Integer = 0 To tablice.Length - 1
+            Dim lista As BindingSource = CType(tablice(i).DataSource, BindingSource)
+            tablice(i).DataSource = Nothing
+            lista.DataMember = relacije(i)
+            tablice(i).DataSource = lista
+        Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
