@@ -43,6 +43,11 @@ Partial Class Form1
         Me.VrsteobjektaTableAdapter.Fill(Me.DB2DataSet.Vrsteobjekta)
         Me.VrsteprojektaTableAdapter.Fill(Me.DB2DataSet.Vrsteprojekta)
         Me.PartneriTableAdapter.Fill(Me.DB2DataSet.Partneri)
+        ' Mono drops the relation that InitializeComponent sets before the partners are there, so
+        ' the contacts are bound through it again (the grid unbound meanwhile).
+        Me.KontaktosobeDataGridView.DataSource = Nothing
+        Me.KontaktosobeBindingSource.DataMember = "Partneri_kontaktosobe"
+        Me.KontaktosobeDataGridView.DataSource = Me.KontaktosobeBindingSource
         ' Docking is set before the panels are hidden and Panel2 is shown, so the first visible
         ' panel already fills the form.
         definiranjevelicineglavnihpanela()
