@@ -97,6 +97,7 @@ Partial Class detaljiprojekta
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button9 = New System.Windows.Forms.Button()
         Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.FINTabPage = New System.Windows.Forms.TabPage()
         Me.FINDataGridView = New System.Windows.Forms.DataGridView()
@@ -619,9 +620,9 @@ Partial Class detaljiprojekta
         'Button1
         '
         Me.Button1.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button1.Location = New System.Drawing.Point(720, 12)
+        Me.Button1.Location = New System.Drawing.Point(700, 12)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(150, 26)
+        Me.Button1.Size = New System.Drawing.Size(130, 26)
         Me.Button1.TabIndex = 32
         Me.Button1.Text = "Snimi"
         Me.Button1.UseVisualStyleBackColor = False
@@ -629,9 +630,9 @@ Partial Class detaljiprojekta
         'Button2
         '
         Me.Button2.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button2.Location = New System.Drawing.Point(720, 44)
+        Me.Button2.Location = New System.Drawing.Point(700, 44)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(150, 26)
+        Me.Button2.Size = New System.Drawing.Size(130, 26)
         Me.Button2.TabIndex = 33
         Me.Button2.Text = "Opći izvještaj"
         Me.Button2.UseVisualStyleBackColor = False
@@ -639,9 +640,9 @@ Partial Class detaljiprojekta
         'Button3
         '
         Me.Button3.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button3.Location = New System.Drawing.Point(720, 76)
+        Me.Button3.Location = New System.Drawing.Point(700, 76)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(150, 26)
+        Me.Button3.Size = New System.Drawing.Size(130, 26)
         Me.Button3.TabIndex = 34
         Me.Button3.Text = "Financijski izvještaj"
         Me.Button3.UseVisualStyleBackColor = False
@@ -649,9 +650,9 @@ Partial Class detaljiprojekta
         'Button4
         '
         Me.Button4.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button4.Location = New System.Drawing.Point(720, 108)
+        Me.Button4.Location = New System.Drawing.Point(700, 108)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(150, 26)
+        Me.Button4.Size = New System.Drawing.Size(130, 26)
         Me.Button4.TabIndex = 35
         Me.Button4.Text = "Ugovorni izvještaj"
         Me.Button4.UseVisualStyleBackColor = False
@@ -659,9 +660,9 @@ Partial Class detaljiprojekta
         'Button5
         '
         Me.Button5.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button5.Location = New System.Drawing.Point(720, 140)
+        Me.Button5.Location = New System.Drawing.Point(700, 140)
         Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(150, 26)
+        Me.Button5.Size = New System.Drawing.Size(130, 26)
         Me.Button5.TabIndex = 36
         Me.Button5.Text = "Dnevnik rada"
         Me.Button5.UseVisualStyleBackColor = False
@@ -669,9 +670,9 @@ Partial Class detaljiprojekta
         'Button6
         '
         Me.Button6.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button6.Location = New System.Drawing.Point(880, 12)
+        Me.Button6.Location = New System.Drawing.Point(700, 172)
         Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(150, 26)
+        Me.Button6.Size = New System.Drawing.Size(130, 26)
         Me.Button6.TabIndex = 37
         Me.Button6.Text = "Pregled radova"
         Me.Button6.UseVisualStyleBackColor = False
@@ -679,9 +680,9 @@ Partial Class detaljiprojekta
         'Button7
         '
         Me.Button7.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button7.Location = New System.Drawing.Point(880, 44)
+        Me.Button7.Location = New System.Drawing.Point(840, 12)
         Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(150, 26)
+        Me.Button7.Size = New System.Drawing.Size(130, 26)
         Me.Button7.TabIndex = 38
         Me.Button7.Text = "Dokumentacija"
         Me.Button7.UseVisualStyleBackColor = False
@@ -689,9 +690,9 @@ Partial Class detaljiprojekta
         'Button8
         '
         Me.Button8.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button8.Location = New System.Drawing.Point(880, 76)
+        Me.Button8.Location = New System.Drawing.Point(840, 44)
         Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(150, 26)
+        Me.Button8.Size = New System.Drawing.Size(130, 26)
         Me.Button8.TabIndex = 39
         Me.Button8.Text = "Opći report"
         Me.Button8.UseVisualStyleBackColor = False
@@ -699,9 +700,9 @@ Partial Class detaljiprojekta
         'Button9
         '
         Me.Button9.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button9.Location = New System.Drawing.Point(880, 108)
+        Me.Button9.Location = New System.Drawing.Point(840, 76)
         Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(150, 26)
+        Me.Button9.Size = New System.Drawing.Size(130, 26)
         Me.Button9.TabIndex = 40
         Me.Button9.Text = "Financije - sve"
         Me.Button9.UseVisualStyleBackColor = False
@@ -709,12 +710,22 @@ Partial Class detaljiprojekta
         'Button10
         '
         Me.Button10.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Button10.Location = New System.Drawing.Point(880, 140)
+        Me.Button10.Location = New System.Drawing.Point(840, 108)
         Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(150, 26)
+        Me.Button10.Size = New System.Drawing.Size(130, 26)
         Me.Button10.TabIndex = 41
         Me.Button10.Text = "Djelatnici"
         Me.Button10.UseVisualStyleBackColor = False
+        '
+        'Button11
+        '
+        Me.Button11.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Button11.Location = New System.Drawing.Point(840, 140)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(130, 26)
+        Me.Button11.TabIndex = 42
+        Me.Button11.Text = "Novi red"
+        Me.Button11.UseVisualStyleBackColor = False
         '
         'TabControl1
         '
@@ -732,8 +743,8 @@ Partial Class detaljiprojekta
         Me.TabControl1.Location = New System.Drawing.Point(12, 236)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(1020, 380)
-        Me.TabControl1.TabIndex = 42
+        Me.TabControl1.Size = New System.Drawing.Size(956, 380)
+        Me.TabControl1.TabIndex = 43
         '
         'FINTabPage
         '
@@ -745,6 +756,7 @@ Partial Class detaljiprojekta
         '
         'FINDataGridView
         '
+        Me.FINDataGridView.AllowUserToAddRows = False
         Me.FINDataGridView.DataSource = Me.FINBindingSource
         Me.FINDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.FINDataGridView.Name = "FINDataGridView"
@@ -760,6 +772,7 @@ Partial Class detaljiprojekta
         '
         'UGDataGridView
         '
+        Me.UGDataGridView.AllowUserToAddRows = False
         Me.UGDataGridView.DataSource = Me.UGBindingSource
         Me.UGDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UGDataGridView.Name = "UGDataGridView"
@@ -775,6 +788,7 @@ Partial Class detaljiprojekta
         '
         'PrimljenepodlogeDataGridView
         '
+        Me.PrimljenepodlogeDataGridView.AllowUserToAddRows = False
         Me.PrimljenepodlogeDataGridView.DataSource = Me.PrimljenepodlogeBindingSource
         Me.PrimljenepodlogeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PrimljenepodlogeDataGridView.Name = "PrimljenepodlogeDataGridView"
@@ -790,6 +804,7 @@ Partial Class detaljiprojekta
         '
         'TroskovidjelatnikaDataGridView
         '
+        Me.TroskovidjelatnikaDataGridView.AllowUserToAddRows = False
         Me.TroskovidjelatnikaDataGridView.DataSource = Me.TroskovidjelatnikaBindingSource
         Me.TroskovidjelatnikaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TroskovidjelatnikaDataGridView.Name = "TroskovidjelatnikaDataGridView"
@@ -805,6 +820,7 @@ Partial Class detaljiprojekta
         '
         'TroskoviprojektaDataGridView
         '
+        Me.TroskoviprojektaDataGridView.AllowUserToAddRows = False
         Me.TroskoviprojektaDataGridView.DataSource = Me.TroskoviprojektaBindingSource
         Me.TroskoviprojektaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TroskoviprojektaDataGridView.Name = "TroskoviprojektaDataGridView"
@@ -820,6 +836,7 @@ Partial Class detaljiprojekta
         '
         'DokumentacijaDataGridView
         '
+        Me.DokumentacijaDataGridView.AllowUserToAddRows = False
         Me.DokumentacijaDataGridView.DataSource = Me.DokumentacijaBindingSource
         Me.DokumentacijaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DokumentacijaDataGridView.Name = "DokumentacijaDataGridView"
@@ -835,6 +852,7 @@ Partial Class detaljiprojekta
         '
         'DjelatnicinaprojektuDataGridView
         '
+        Me.DjelatnicinaprojektuDataGridView.AllowUserToAddRows = False
         Me.DjelatnicinaprojektuDataGridView.AutoGenerateColumns = False
         Me.DjelatnicinaprojektuDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DjelatnicinaprojektudjelatnikaColumn, Me.DjelatnicinaprojektubrojsatiColumn, Me.DjelatnicinaprojektuvrijednostsataColumn, Me.DjelatnicinaprojektuukupnodjelatnikColumn})
         Me.DjelatnicinaprojektuDataGridView.DataSource = Me.DjelatnicinaprojektuBindingSource
@@ -879,6 +897,7 @@ Partial Class detaljiprojekta
         '
         'Trosdjel2DataGridView
         '
+        Me.Trosdjel2DataGridView.AllowUserToAddRows = False
         Me.Trosdjel2DataGridView.AutoGenerateColumns = False
         Me.Trosdjel2DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Trosdjel2datumColumn, Me.Trosdjel2satiColumn, Me.Trosdjel2djelatnikColumn, Me.Trosdjel2opisColumn})
         Me.Trosdjel2DataGridView.DataSource = Me.Trosdjel2BindingSource
@@ -919,8 +938,9 @@ Partial Class detaljiprojekta
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ClientSize = New System.Drawing.Size(1044, 628)
+        Me.ClientSize = New System.Drawing.Size(980, 628)
         Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.Button10)
         Me.Controls.Add(Me.Button9)
         Me.Controls.Add(Me.Button8)
@@ -1062,6 +1082,7 @@ Partial Class detaljiprojekta
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents FINTabPage As System.Windows.Forms.TabPage
     Friend WithEvents FINDataGridView As System.Windows.Forms.DataGridView

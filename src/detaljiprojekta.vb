@@ -103,4 +103,10 @@ Public Class detaljiprojekta
         Dim forma As New Form2
         forma.Show()
     End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        ' A new row in the open tab's grid (Mono's grid loses what is typed into its own new row).
+        Dim tablica As DataGridView = CType(TabControl1.SelectedTab.Controls(0), DataGridView)
+        CType(tablica.DataSource, BindingSource).AddNew()
+    End Sub
 End Class

@@ -129,6 +129,7 @@ Partial Class korisniciprograma
         '
         'KorisniciDataGridView
         '
+        Me.KorisniciDataGridView.AllowUserToAddRows = False
         Me.KorisniciDataGridView.AutoGenerateColumns = False
         Me.KorisniciDataGridView.BackgroundColor = System.Drawing.Color.White
         Me.KorisniciDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

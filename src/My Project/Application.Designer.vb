@@ -25,7 +25,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            If My.Application.CommandLineArgs.Contains("aktivacija") Then
+            If Me.CommandLineArgs.Contains("aktivacija") Then
                 Me.MainForm = Global.Support.unoslicence
             Else
                 Me.MainForm = Global.Support.loginstart

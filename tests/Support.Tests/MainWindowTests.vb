@@ -44,4 +44,14 @@ Public Class MainWindowTests
         Assert.Equal("Gradnja d.o.o.", ds.Partneri.Single().Naziv)
         Assert.Equal("Ana Anić", ds.kontaktosobe.Single().Imeiprezime)
     End Sub
+
+    <Fact>
+    Public Sub ProgramUsersAreListedEditedAndSaved()
+        Dim korisnici As New Support.korisniciprograma
+        korisnici.Show()
+        Assert.Equal("korisnik", korisnici.KorisniciDataGridView.Rows(0).Cells(1).Value)
+        korisnici.DB2DataSet.korisnici(0).password = "tajna"
+        korisnici.KorisniciBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("tajna", New Support.DB2DataSetTableAdapters.korisniciTableAdapter().login("korisnik"))
+    End Sub
 End Class
