@@ -149,6 +149,7 @@ Partial Public Class Form1
     Private Sub PictureBox26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox26.Click
         ' The new row exists only in the DataSet until the save button commits and updates it.
         Me.PartneriBindingSource.AddNew()
+        Me.PartneriBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
     Private Sub PictureBox30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
@@ -195,10 +196,12 @@ Partial Public Class Form1
         ' Like the other AddNew buttons, this row is kept only after the matching save button
         ' runs.
         Me.VrstetroskovaBindingSource.AddNew()
+        Me.VrstetroskovaBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
     Private Sub PictureBox44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox44.Click
         Me.StatusiugovoraBindingSource.AddNew()
+        Me.StatusiugovoraBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
     Private Sub PictureBox25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
@@ -209,6 +212,7 @@ Partial Public Class Form1
 
     Private Sub PictureBox45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox45.Click
         Me.DjelatniciBindingSource.AddNew()
+        Me.DjelatniciBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
     Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
@@ -219,6 +223,7 @@ Partial Public Class Form1
 
     Private Sub PictureBox43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox43.Click
         Me.VrsteobjektaBindingSource.AddNew()
+        Me.VrsteobjektaBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
     Private Sub PictureBox33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox33.Click

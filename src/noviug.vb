@@ -17,6 +17,7 @@ Public Class noviug
 
         ' Blank row for the project number box to edit.
         OsnovnipodaciBindingSource.AddNew()
+        OsnovnipodaciBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -52,4 +52,69 @@ Public Class ProjectFormTests
         detalji.sortdata(0)
         Assert.Equal(0, detalji.DB2DataSet.Osnovnipodaci.Count + detalji.DB2DataSet.FIN.Count)
     End Sub
+
+    <Fact>
+    Public Sub WorkEntryIsLoggedReportedAndDeletedWithItsHoursGivenBack()
+        Dim djelatnici As New Support.DB2DataSetTableAdapters.DjelatniciTableAdapter
+        Dim ds As New Support.DB2DataSet
+        ds.Djelatnici.AddDjelatniciRow("Ivan Horvat")
+        djelatnici.Update(ds.Djelatnici)
+        djelatnici.Fill(ds.Djelatnici)
+        Dim ivan As Integer = ds.Djelatnici.Single().ID
+        Dim detalji = NewProject("P-1")
+        ' Ivan on the project with 10 hours, and a work entry of 6 hours, entered in the grids.
+        detalji.TabControl1.SelectedTab = detalji.DjelatnicinaprojektuTabPage
+        detalji.Button11.PerformClick()
+        Dim naProjektu = CType(detalji.DjelatnicinaprojektuBindingSource.Current, DataRowView)
+        naProjektu("djelatnika") = ivan
+        naProjektu("brojsati") = 10
+        detalji.TabControl1.SelectedTab = detalji.Trosdjel2TabPage
+        detalji.Button11.PerformClick()
+        Dim unos = CType(detalji.Trosdjel2BindingSource.Current, DataRowView)
+        unos("datum") = New Date(2026, 12, 14)
+        unos("sati") = 6
+        unos("djelatnik") = ivan
+        unos("opis") = "Idejno rješenje"
+        detalji.Button1.PerformClick()
+
+        detalji.Button5.PerformClick()
+        Dim dnevnik = Application.OpenForms.OfType(Of Support.dnevnikradaforma)().Single()
+        Assert.Equal("Ivan Horvat", dnevnik.DB2DataSet.dnevnikradapoidprojekta.Single().Imeiprezime)
+
+        detalji.Button6.PerformClick()
+        Dim pregled = Application.OpenForms.OfType(Of Support.pregledradova)().Single()
+        pregled.BrisanjeradovaDataGridView.CurrentCell = pregled.BrisanjeradovaDataGridView.Rows(0).Cells(0)
+        Using odgovor As New Dialogs(DialogResult.Yes)
+            pregled.Button1.PerformClick()
+            Assert.Equal({"Želite li zaista obrisati označeni zapis?", "Zapis obrisan!"}, odgovor.Texts)
+        End Using
+        Assert.Empty(pregled.DB2DataSet.brisanjeradova)
+        Dim projekt As Integer = CInt(Support.My.Settings.ajdiprojekta)
+        Assert.Equal(4, New Support.DB2DataSetTableAdapters.djelatnicinaprojektuTableAdapter().brojsatipoprojektuidjelatniku(projekt, ivan))
+    End Sub
+
+    <Fact>
+    Public Sub ProjectButtonsOpenTheProjectsFormsAndStoreADocument()
+        Dim detalji = NewProject("P-1")
+        Dim projekt As Integer = CInt(Support.My.Settings.ajdiprojekta)
+        ' The file that Button7's dialog puts into the settings (the dialog itself needs a user).
+        Support.My.Settings.docpath = "/tmp/nacrt.pdf"
+        Dim opis As New Support.docopis
+        opis.Show()
+        opis.TextBox1.Text = "Nacrt"
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(opis.PictureBox1, {EventArgs.Empty})
+        detalji.sortdata(projekt)
+        Dim dokument = detalji.DB2DataSet.dokumentacija.Single()
+        Assert.Equal({"/tmp/nacrt.pdf", "Nacrt"}, {dokument.path, dokument.opis})
+
+        For Each gumb In {detalji.Button2, detalji.Button3, detalji.Button4, detalji.Button8, detalji.Button9, detalji.Button10}
+            gumb.PerformClick()
+        Next
+        Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form3)().Single().DB2DataSet.opciquery.Single().Brojprojekta)
+        Assert.Equal(22, Application.OpenForms.OfType(Of Support.financijskireport)().Single().DB2DataSet.reportfinancije.Count)
+        Assert.Equal(22, Application.OpenForms.OfType(Of Support.ugovorniizvjestaj)().Single().DB2DataSet.reportugovor.Count)
+        Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.opcireport)().Single().DB2DataSet.opcireport.Single().Brojprojekta)
+        Assert.Equal(22, Application.OpenForms.OfType(Of Support.Finsve)().Single().DB2DataSet.FIN.Count)
+        Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form2)().Single().DB2DataSet.Osnovnipodaci.Single().Brojprojekta)
+    End Sub
 End Class
