@@ -113,12 +113,14 @@ Partial Class detaljiprojekta
         Me.DokumentacijaDataGridView = New System.Windows.Forms.DataGridView()
         Me.DjelatnicinaprojektuTabPage = New System.Windows.Forms.TabPage()
         Me.DjelatnicinaprojektuDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DjelatnicinaprojektuDjelatnikComboBox = New System.Windows.Forms.ComboBox()
         Me.DjelatnicinaprojektudjelatnikaColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.DjelatnicinaprojektubrojsatiColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DjelatnicinaprojektuvrijednostsataColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DjelatnicinaprojektuukupnodjelatnikColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Trosdjel2TabPage = New System.Windows.Forms.TabPage()
         Me.Trosdjel2DataGridView = New System.Windows.Forms.DataGridView()
+        Me.Trosdjel2DjelatnikComboBox = New System.Windows.Forms.ComboBox()
         Me.Trosdjel2datumColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Trosdjel2satiColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Trosdjel2djelatnikColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
@@ -845,10 +847,22 @@ Partial Class detaljiprojekta
         'DjelatnicinaprojektuTabPage
         '
         Me.DjelatnicinaprojektuTabPage.Controls.Add(Me.DjelatnicinaprojektuDataGridView)
+        Me.DjelatnicinaprojektuTabPage.Controls.Add(Me.DjelatnicinaprojektuDjelatnikComboBox)
         Me.DjelatnicinaprojektuTabPage.Name = "DjelatnicinaprojektuTabPage"
         Me.DjelatnicinaprojektuTabPage.TabIndex = 6
         Me.DjelatnicinaprojektuTabPage.Text = "Djelatnici na projektu"
         Me.DjelatnicinaprojektuTabPage.UseVisualStyleBackColor = True
+        '
+        'DjelatnicinaprojektuDjelatnikComboBox
+        '
+        Me.DjelatnicinaprojektuDjelatnikComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DjelatnicinaprojektuBindingSource, "djelatnika", True))
+        Me.DjelatnicinaprojektuDjelatnikComboBox.DataSource = Me.DjelatniciBindingSource
+        Me.DjelatnicinaprojektuDjelatnikComboBox.DisplayMember = "Imeiprezime"
+        Me.DjelatnicinaprojektuDjelatnikComboBox.Dock = System.Windows.Forms.DockStyle.Top
+        Me.DjelatnicinaprojektuDjelatnikComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.DjelatnicinaprojektuDjelatnikComboBox.Name = "DjelatnicinaprojektuDjelatnikComboBox"
+        Me.DjelatnicinaprojektuDjelatnikComboBox.TabIndex = 1
+        Me.DjelatnicinaprojektuDjelatnikComboBox.ValueMember = "ID"
         '
         'DjelatnicinaprojektuDataGridView
         '
@@ -864,6 +878,7 @@ Partial Class detaljiprojekta
         '
         Me.DjelatnicinaprojektudjelatnikaColumn.DataPropertyName = "djelatnika"
         Me.DjelatnicinaprojektudjelatnikaColumn.DataSource = Me.DjelatniciBindingSource
+        Me.DjelatnicinaprojektudjelatnikaColumn.ReadOnly = True
         Me.DjelatnicinaprojektudjelatnikaColumn.DisplayMember = "Imeiprezime"
         Me.DjelatnicinaprojektudjelatnikaColumn.ValueMember = "ID"
         Me.DjelatnicinaprojektudjelatnikaColumn.HeaderText = "Djelatnik"
@@ -890,10 +905,22 @@ Partial Class detaljiprojekta
         'Trosdjel2TabPage
         '
         Me.Trosdjel2TabPage.Controls.Add(Me.Trosdjel2DataGridView)
+        Me.Trosdjel2TabPage.Controls.Add(Me.Trosdjel2DjelatnikComboBox)
         Me.Trosdjel2TabPage.Name = "Trosdjel2TabPage"
         Me.Trosdjel2TabPage.TabIndex = 7
         Me.Trosdjel2TabPage.Text = "Dnevnik rada"
         Me.Trosdjel2TabPage.UseVisualStyleBackColor = True
+        '
+        'Trosdjel2DjelatnikComboBox
+        '
+        Me.Trosdjel2DjelatnikComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.Trosdjel2BindingSource, "djelatnik", True))
+        Me.Trosdjel2DjelatnikComboBox.DataSource = Me.DjelatniciBindingSource
+        Me.Trosdjel2DjelatnikComboBox.DisplayMember = "Imeiprezime"
+        Me.Trosdjel2DjelatnikComboBox.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Trosdjel2DjelatnikComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Trosdjel2DjelatnikComboBox.Name = "Trosdjel2DjelatnikComboBox"
+        Me.Trosdjel2DjelatnikComboBox.TabIndex = 1
+        Me.Trosdjel2DjelatnikComboBox.ValueMember = "ID"
         '
         'Trosdjel2DataGridView
         '
@@ -921,6 +948,7 @@ Partial Class detaljiprojekta
         '
         Me.Trosdjel2djelatnikColumn.DataPropertyName = "djelatnik"
         Me.Trosdjel2djelatnikColumn.DataSource = Me.DjelatniciBindingSource
+        Me.Trosdjel2djelatnikColumn.ReadOnly = True
         Me.Trosdjel2djelatnikColumn.DisplayMember = "Imeiprezime"
         Me.Trosdjel2djelatnikColumn.ValueMember = "ID"
         Me.Trosdjel2djelatnikColumn.HeaderText = "Djelatnik"
@@ -1098,12 +1126,14 @@ Partial Class detaljiprojekta
     Friend WithEvents DokumentacijaDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents DjelatnicinaprojektuTabPage As System.Windows.Forms.TabPage
     Friend WithEvents DjelatnicinaprojektuDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DjelatnicinaprojektuDjelatnikComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents DjelatnicinaprojektudjelatnikaColumn As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents DjelatnicinaprojektubrojsatiColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DjelatnicinaprojektuvrijednostsataColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DjelatnicinaprojektuukupnodjelatnikColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Trosdjel2TabPage As System.Windows.Forms.TabPage
     Friend WithEvents Trosdjel2DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Trosdjel2DjelatnikComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Trosdjel2datumColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Trosdjel2satiColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Trosdjel2djelatnikColumn As System.Windows.Forms.DataGridViewComboBoxColumn

@@ -39,6 +39,8 @@ Public Class detaljiprojekta
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Validate()
+        ' Mono's Validate leaves the open grid's cell in edit.
+        CType(TabControl1.SelectedTab.Controls(0), DataGridView).EndEdit()
         Me.OsnovnipodaciBindingSource.EndEdit()
         Me.FINBindingSource.EndEdit()
         Me.UGBindingSource.EndEdit()

@@ -73,6 +73,7 @@ Partial Class pregledradova
         '
         'BrisanjeradovaDataGridView
         '
+        Me.BrisanjeradovaDataGridView.AllowUserToAddRows = False
         Me.BrisanjeradovaDataGridView.AutoGenerateColumns = False
         Me.BrisanjeradovaDataGridView.BackgroundColor = System.Drawing.Color.White
         Me.BrisanjeradovaDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
