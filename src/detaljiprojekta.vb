@@ -15,6 +15,15 @@ Public Class detaljiprojekta
     ''' My.Settings.ajdiprojekta. An ID of 0 finds no project and leaves the form empty.
     ''' </summary>
     Public Sub sortdata(ByVal ID As Integer)
+        ' Mono drops a relation that InitializeComponent names before its source, and a grid takes
+        ' its columns only when it is bound: the lists are joined to the relations again here, and
+        ' the grids bound again once the project is loaded.
+        Dim tablice As DataGridView() = {FINDataGridView, UGDataGridView, PrimljenepodlogeDataGridView, TroskovidjelatnikaDataGridView, TroskoviprojektaDataGridView, DokumentacijaDataGridView, DjelatnicinaprojektuDataGridView, Trosdjel2DataGridView}
+        Dim liste As BindingSource() = {FINBindingSource, UGBindingSource, PrimljenepodlogeBindingSource, TroskovidjelatnikaBindingSource, TroskoviprojektaBindingSource, DokumentacijaBindingSource, DjelatnicinaprojektuBindingSource, Trosdjel2BindingSource}
+        Dim relacije As String() = {"Osnovnipodaci_FIN", "Osnovnipodaci_UG", "Osnovnipodaci_Primljenepodloge", "Osnovnipodaci_Troskovidjelatnika", "Osnovnipodaci_Troskoviprojekta", "Osnovnipodaci_dokumentacija", "Osnovnipodaci_djelatnicinaprojektu", "Osnovnipodaci_trosdjel2"}
+        For i As Integer = 0 To liste.Length - 1
+            liste(i).DataMember = relacije(i)
+        Next
         My.Settings.ajdiprojekta = CStr(ID)
         Me.OsnovnipodaciTableAdapter.FillByID(Me.DB2DataSet.Osnovnipodaci, ID)
         Me.FINTableAdapter.FillByProjektID(Me.DB2DataSet.FIN, ID)
@@ -25,15 +34,9 @@ Public Class detaljiprojekta
         Me.DokumentacijaTableAdapter.FillByidprojekta(Me.DB2DataSet.dokumentacija, ID)
         Me.DjelatnicinaprojektuTableAdapter.FillByidprojekta(Me.DB2DataSet.djelatnicinaprojektu, ID)
         Me.Trosdjel2TableAdapter.FillByidprojekta(Me.DB2DataSet.trosdjel2, ID)
-        ' Mono drops a relation it cannot resolve while the parent list is empty, and a grid takes
-        ' its columns when it is bound, so the grids are bound through the relations again now.
-        Dim tablice As DataGridView() = {FINDataGridView, UGDataGridView, PrimljenepodlogeDataGridView, TroskovidjelatnikaDataGridView, TroskoviprojektaDataGridView, DokumentacijaDataGridView, DjelatnicinaprojektuDataGridView, Trosdjel2DataGridView}
-        Dim relacije As String() = {"Osnovnipodaci_FIN", "Osnovnipodaci_UG", "Osnovnipodaci_Primljenepodloge", "Osnovnipodaci_Troskovidjelatnika", "Osnovnipodaci_Troskoviprojekta", "Osnovnipodaci_dokumentacija", "Osnovnipodaci_djelatnicinaprojektu", "Osnovnipodaci_trosdjel2"}
         For i As Integer = 0 To tablice.Length - 1
-            Dim lista As BindingSource = CType(tablice(i).DataSource, BindingSource)
             tablice(i).DataSource = Nothing
-            lista.DataMember = relacije(i)
-            tablice(i).DataSource = lista
+            tablice(i).DataSource = liste(i)
         Next
     End Sub
 
