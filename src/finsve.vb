@@ -12,6 +12,8 @@ Public Class Finsve
     Private Sub Finsve_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.FINTableAdapter.Fill(Me.DB2DataSet.FIN)
         Me.OsnovnipodaciTableAdapter.Fill(Me.DB2DataSet.Osnovnipodaci)
+        ' Mono drops the relation that InitializeComponent names before its source: join it again.
+        Me.FINBindingSource.DataMember = "Osnovnipodaci_FIN"
 
     End Sub
 End Class

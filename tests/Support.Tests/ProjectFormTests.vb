@@ -107,6 +107,8 @@ Public Class ProjectFormTests
         Dim dokument = detalji.DB2DataSet.dokumentacija.Single()
         Assert.Equal({"/tmp/nacrt.pdf", "Nacrt"}, {dokument.path, dokument.opis})
 
+        detalji.DB2DataSet.FIN(0).Sit1 = "Situacija 1"
+        detalji.Button1.PerformClick()
         For Each gumb In {detalji.Button2, detalji.Button3, detalji.Button4, detalji.Button8, detalji.Button9, detalji.Button10}
             gumb.PerformClick()
         Next
@@ -114,7 +116,7 @@ Public Class ProjectFormTests
         Assert.Equal(22, Application.OpenForms.OfType(Of Support.financijskireport)().Single().DB2DataSet.reportfinancije.Count)
         Assert.Equal(22, Application.OpenForms.OfType(Of Support.ugovorniizvjestaj)().Single().DB2DataSet.reportugovor.Count)
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.opcireport)().Single().DB2DataSet.opcireport.Single().Brojprojekta)
-        Assert.Equal(22, Application.OpenForms.OfType(Of Support.Finsve)().Single().DB2DataSet.FIN.Count)
+        Assert.Equal("Situacija 1", Application.OpenForms.OfType(Of Support.Finsve)().Single().Sit1TextBox.Text)
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form2)().Single().DB2DataSet.Osnovnipodaci.Single().Brojprojekta)
     End Sub
 End Class
