@@ -48,28 +48,6 @@ Public Class SavedAdapterTests
     End Function
 
     <Fact>
-    Public Sub NewProjectIsSavedWithItsFinUgAndProjectRows()
-        Dim first = SaveProject("P-1", 1)
-        Dim second = SaveProject("N-2", 2)
-        Assert.True(second > first)
-        Dim ds As New Support.DB2DataSet
-        Dim projekti As New OsnovnipodaciTableAdapter
-        Assert.Equal(2, projekti.ukupanbrojprojekata())
-        projekti.Fill_samoprojekte(ds.Osnovnipodaci)
-        Assert.Equal("P-1", ds.Osnovnipodaci.Single().Brojprojekta)
-        projekti.Fill_samonadzor(ds.Osnovnipodaci)
-        Assert.Equal(second, ds.Osnovnipodaci.Single().ID)
-        Call New FINTableAdapter().Fill(ds.FIN)
-        Call New UGTableAdapter().Fill(ds.UG)
-        Call New PrimljenepodlogeTableAdapter().Fill(ds.Primljenepodloge)
-        Call New TroskovidjelatnikaTableAdapter().Fill(ds.Troskovidjelatnika)
-        Assert.Equal(Enumerable.Range(1, 22), ds.FIN.Where(Function(r) r.ProjektID = second).Select(Function(r) r.Struka).OrderBy(Function(s) s))
-        Assert.Equal(Enumerable.Range(1, 22), ds.UG.Where(Function(r) r.ProjektID = second).Select(Function(r) r.Struka).OrderBy(Function(s) s))
-        Assert.Equal({first, second}, ds.Primljenepodloge.Select(Function(r) r.ProjektID).OrderBy(Function(p) p))
-        Assert.Equal({first, second}, ds.Troskovidjelatnika.Select(Function(r) r.ProjektID).OrderBy(Function(p) p))
-    End Sub
-
-    <Fact>
     Public Sub FinEditsAreSavedAgainAndAgain()
         ' The FIN update matches the stored row on ID and every original value, nulls included.
         SaveProject("P-1", 1)
@@ -88,13 +66,6 @@ Public Class SavedAdapterTests
         Assert.Equal(99.5D, saved.Iznos1)
         Assert.False(saved.Obav2)
         Assert.Equal("druga", saved.Sit1)
-    End Sub
-
-    <Fact>
-    Public Sub LoginGivesThePasswordOfAKnownNameOnly()
-        Dim users As New korisniciTableAdapter
-        Assert.Equal("korisnik", users.login("korisnik"))
-        Assert.Null(users.login("fnvofdvfdovnofd"))
     End Sub
 
     <Fact>

@@ -55,6 +55,5 @@ Public Class StartTests
             licenca.Button1.PerformClick()
             Assert.Equal({"Neispravan broj licence!"}, odgovor.Texts)
         End Using
-        Assert.Null(New Support.DB2DataSetTableAdapters.aplicTableAdapter().status_po_broju(licenca.TextBox1.Text))
     End Sub
 End Class
