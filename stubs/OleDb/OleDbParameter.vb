@@ -13,13 +13,8 @@ Namespace Global.System.Data.OleDb
         [Boolean]
         Currency
         [Date]
-        [Decimal]
-        [Double]
         [Integer]
         LongVarWChar
-        Numeric
-        SmallInt
-        VarWChar
         WChar
     End Enum
 
