@@ -1,5 +1,5 @@
 ' Stands in for the Access OLE DB provider (System.Data.OleDb): DbDataAdapter's own Fill and Update,
-' with the commands that run on SQLite.
+' with the commands that run on SQLite. A row that an INSERT stored takes the ID that the database gave it.
 Option Strict Off
 Option Explicit On
 
@@ -45,5 +45,19 @@ Namespace Global.System.Data.OleDb
                 MyBase.DeleteCommand = value
             End Set
         End Property
+
+        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+            If value.StatementType = StatementType.Insert AndAlso value.Status = UpdateStatus.Continue Then
+                ' The adapter may have accepted the inserted row already: then the new ID is accepted too.
+                Dim accepted As Boolean = value.Row.RowState = DataRowState.Unchanged
+                For Each column As DataColumn In value.Row.Table.Columns
+                    If column.AutoIncrement Then
+                        value.Row(column) = New OleDbCommand() With {.CommandText = "SELECT last_insert_rowid()", .Connection = CType(value.Command.Connection, OleDbConnection)}.ExecuteScalar()
+                    End If
+                Next
+                If accepted Then value.Row.AcceptChanges()
+            End If
+            MyBase.OnRowUpdated(value)
+        End Sub
     End Class
 End Namespace

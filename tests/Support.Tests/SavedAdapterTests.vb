@@ -120,4 +120,19 @@ Public Class SavedAdapterTests
         kontakti.Fill(saved.kontaktosobe)
         Assert.Equal(0, saved.Partneri.Count + saved.kontaktosobe.Count)
     End Sub
+
+    <Fact>
+    Public Sub InsertedRowsTakeTheirStoredIDAndAreUpdatedAgain()
+        Dim djelatnici As New DjelatniciTableAdapter
+        Dim ds As New Support.DB2DataSet
+        ds.Djelatnici.AddDjelatniciRow("Ivan Horvat")
+        ds.Djelatnici.AddDjelatniciRow("Marko Marić")
+        djelatnici.Update(ds.Djelatnici)
+        ds.Djelatnici(1).Imeiprezime = "Marko Marković"
+        Assert.Equal(1, djelatnici.Update(ds.Djelatnici))
+        Dim saved As New Support.DB2DataSet
+        djelatnici.Fill(saved.Djelatnici)
+        Assert.Equal(saved.Djelatnici.Select(Function(r) r.ID), ds.Djelatnici.Select(Function(r) r.ID))
+        Assert.Equal({"Ivan Horvat", "Marko Marković"}, saved.Djelatnici.Select(Function(r) r.Imeiprezime))
+    End Sub
 End Class
