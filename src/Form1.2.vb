@@ -44,10 +44,13 @@ Partial Class Form1
         Me.VrsteprojektaTableAdapter.Fill(Me.DB2DataSet.Vrsteprojekta)
         Me.PartneriTableAdapter.Fill(Me.DB2DataSet.Partneri)
         ' Mono drops the relation that InitializeComponent sets before the partners are there, so
-        ' the contacts are bound through it again (the grid unbound meanwhile).
+        ' the contacts are bound through it again. Each time the relation gives the list of another
+        ' partner, Mono's grid would move to a contact at the position of the partner before, which
+        ' may not be there: the position is set for the new list first.
         Me.KontaktosobeDataGridView.DataSource = Nothing
         Me.KontaktosobeBindingSource.DataMember = "Partneri_kontaktosobe"
         Me.KontaktosobeDataGridView.DataSource = Me.KontaktosobeBindingSource
+        AddHandler Me.KontaktosobeBindingSource.CurrencyManager.MetaDataChanged, Sub() Me.KontaktosobeBindingSource.CurrencyManager.Refresh()
         ' Docking is set before the panels are hidden and Panel2 is shown, so the first visible
         ' panel already fills the form.
         definiranjevelicineglavnihpanela()

@@ -152,14 +152,44 @@ Partial Public Class Form1
         Me.PartneriBindingSource.MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 
+    ' Mono's grid adds the contact of its new row as a pending row that it loses or stores blank,
+    ' and it enters that row also when it moves to a position of the list before: the contact is
+    ' added here when the new row is entered, and the grid's own adding is held off meanwhile.
+    Private Sub KontaktosobeDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles KontaktosobeDataGridView.CellEnter
+        If e.RowIndex <> Me.KontaktosobeDataGridView.NewRowIndex Then Return
+        Me.KontaktosobeBindingSource.RaiseListChangedEvents = False
+        Me.KontaktosobeBindingSource.AllowNew = False
+        Me.KontaktosobeBindingSource.RaiseListChangedEvents = True
+        If e.RowIndex = Me.KontaktosobeBindingSource.Count Then
+            Me.DB2DataSet.kontaktosobe.AddkontaktosobeRow(CType(CType(Me.PartneriBindingSource.Current, DataRowView).Row, DB2DataSet.PartneriRow), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Me.KontaktosobeDataGridView.CurrentCell = Me.KontaktosobeDataGridView(e.ColumnIndex, e.RowIndex)
+        End If
+        Me.BeginInvoke(New MethodInvoker(AddressOf DopustiNoviRedKontakata))
+    End Sub
+
+    ' The grid's new row again, once the grid is done with the row that it entered.
+    Private Sub DopustiNoviRedKontakata()
+        Me.KontaktosobeBindingSource.RaiseListChangedEvents = False
+        Me.KontaktosobeBindingSource.AllowNew = True
+        Me.KontaktosobeBindingSource.RaiseListChangedEvents = True
+        Me.KontaktosobeDataGridView.AllowUserToAddRows = False
+        Me.KontaktosobeDataGridView.AllowUserToAddRows = True
+    End Sub
+
     Private Sub PictureBox30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
         ' Both pending edits are committed first. Partners are then written before contacts.
         Me.PartneriBindingSource.EndEdit()
         Me.KontaktosobeBindingSource.EndEdit()
+        ' A contact that the grid's new row added and that was left empty is not stored.
+        For Each prazan As DataRow In Me.DB2DataSet.kontaktosobe.Select("Imeiprezime IS NULL AND Tel IS NULL AND Mob IS NULL AND Fax IS NULL AND Napomena IS NULL AND Zaduzenje IS NULL AND Adresa IS NULL", "", DataViewRowState.Added)
+            prazan.Delete()
+        Next
         Me.PartneriTableAdapter.Update(Me.DB2DataSet.Partneri)
         Me.KontaktosobeTableAdapter.Update(Me.DB2DataSet.kontaktosobe)
         ' Contacts are reloaded after the save so the table matches the database.
         Me.KontaktosobeTableAdapter.Fill(Me.DB2DataSet.kontaktosobe)
+        ' Mono keeps the contacts' list of a new partner on its ID from before the save: it is made again.
+        Me.PartneriBindingSource.ResetBindings(False)
 
         potvrdi()
     End Sub

@@ -116,23 +116,45 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub PartnerIsAddedAndSavedWithItsContact()
+        ' Gradnja with a contact and Projekt without any, then a partner added in the view.
+        Dim ds As New Support.DB2DataSet
+        ds.Partneri.AddPartneriRow("Gradnja d.o.o.", Nothing, "Zagreb", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        ds.Partneri.AddPartneriRow("Projekt d.d.", Nothing, "Split", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Call New PartneriTableAdapter().Update(ds.Partneri)
+        ds.kontaktosobe.AddkontaktosobeRow(ds.Partneri(0), "Ivo Ivić", Nothing, Nothing, Nothing, Nothing, Nothing, "Ilica 1")
+        Call New kontaktosobeTableAdapter().Update(ds.kontaktosobe)
         Dim glavna = OpenMain()
         Click(glavna.PictureBox7)
         Click(glavna.PictureBox26)
-        glavna.NazivTextBox.Text = "Projekt d.d."
+        glavna.NazivTextBox.Text = "Zidar d.o.o."
         glavna.NazivTextBox.DataBindings(0).WriteValue()
-        ' A contact typed into the partner's contact grid.
-        Dim kontakt = glavna.DB2DataSet.kontaktosobe.NewkontaktosobeRow()
-        kontakt.Imeiprezime = "Ana Anić"
-        kontakt.idpartnera = CType(glavna.PartneriBindingSource.Current, DataRowView)("ID")
-        glavna.DB2DataSet.kontaktosobe.AddkontaktosobeRow(kontakt)
+        Click(glavna.PictureBox30)
+        Application.DoEvents()
+        ' A contact typed into the grid's new row of the saved partner.
+        Dim kontakti = glavna.KontaktosobeDataGridView
+        kontakti.CurrentCell = kontakti(2, kontakti.NewRowIndex)
+        kontakti.BeginEdit(True)
+        kontakti.EditingControl.Text = "Ana Anić"
+        kontakti.EndEdit()
+        Application.DoEvents()
+        ' The new row entered again and left empty adds nothing.
+        kontakti.CurrentCell = kontakti(2, kontakti.NewRowIndex)
+        Application.DoEvents()
+        kontakti.CurrentCell = kontakti(2, 0)
         Click(glavna.PictureBox30)
         Assert.True(Application.OpenForms.OfType(Of Support.Snimljeno)().Any())
-        Dim ds As New Support.DB2DataSet
-        Call New PartneriTableAdapter().Fill(ds.Partneri)
-        Call New kontaktosobeTableAdapter().Fill(ds.kontaktosobe)
-        Assert.Equal("Projekt d.d.", ds.Partneri.Single().Naziv)
-        Assert.Equal("Ana Anić", ds.kontaktosobe.Single().Imeiprezime)
+        Dim imena = {"Ivo Ivić", "", "Ana Anić"}
+        For Each partner In {1, 0, 2, 1, 2, 0}
+            glavna.PartneriDataGridView.CurrentCell = glavna.PartneriDataGridView(0, partner)
+            Application.DoEvents()
+            Assert.Equal(imena(partner), String.Concat(kontakti.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).FormattedValue)))
+        Next
+        Dim spremljeno As New Support.DB2DataSet
+        Call New PartneriTableAdapter().Fill(spremljeno.Partneri)
+        Call New kontaktosobeTableAdapter().Fill(spremljeno.kontaktosobe)
+        Dim kontakt = spremljeno.kontaktosobe.Single(Function(k) k.Imeiprezime = "Ana Anić")
+        Assert.Equal(spremljeno.Partneri.Single(Function(p) p.Naziv = "Zidar d.o.o.").ID, kontakt.idpartnera)
+        Assert.Equal(2, spremljeno.kontaktosobe.Count)
     End Sub
 
     <Fact>
