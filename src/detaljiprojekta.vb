@@ -113,5 +113,6 @@ Public Class detaljiprojekta
         ' A new row in the open tab's grid (Mono's grid loses what is typed into its own new row).
         Dim tablica As DataGridView = CType(TabControl1.SelectedTab.Controls(0), DataGridView)
         CType(tablica.DataSource, BindingSource).AddNew()
+        CType(tablica.DataSource, BindingSource).MoveLast() ' Mono stays on the old row after AddNew
     End Sub
 End Class

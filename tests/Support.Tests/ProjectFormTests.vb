@@ -58,28 +58,32 @@ Public Class ProjectFormTests
         Dim djelatnici As New Support.DB2DataSetTableAdapters.DjelatniciTableAdapter
         Dim ds As New Support.DB2DataSet
         ds.Djelatnici.AddDjelatniciRow("Ivan Horvat")
+        ds.Djelatnici.AddDjelatniciRow("Marko Marić")
         djelatnici.Update(ds.Djelatnici)
         djelatnici.Fill(ds.Djelatnici)
-        Dim ivan As Integer = ds.Djelatnici.Single().ID
+        Dim ivan As Integer = ds.Djelatnici(0).ID, marko As Integer = ds.Djelatnici(1).ID
         Dim detalji = NewProject("P-1")
-        ' Ivan on the project with 10 hours, and a work entry of 6 hours, entered in the grids.
+        ' Ivan on the project with 10 hours, and work entries of Ivan (6 hours) and Marko (3 hours)
+        ' added in one go, entered in the grids.
         detalji.TabControl1.SelectedTab = detalji.DjelatnicinaprojektuTabPage
         detalji.Button11.PerformClick()
         Dim naProjektu = CType(detalji.DjelatnicinaprojektuBindingSource.Current, DataRowView)
         naProjektu("djelatnika") = ivan
         naProjektu("brojsati") = 10
         detalji.TabControl1.SelectedTab = detalji.Trosdjel2TabPage
-        detalji.Button11.PerformClick()
-        Dim unos = CType(detalji.Trosdjel2BindingSource.Current, DataRowView)
-        unos("datum") = New Date(2026, 12, 14)
-        unos("sati") = 6
-        unos("djelatnik") = ivan
-        unos("opis") = "Idejno rješenje"
+        For Each rad In {New With {.Djelatnik = ivan, .Sati = 6}, New With {.Djelatnik = marko, .Sati = 3}}
+            detalji.Button11.PerformClick()
+            Dim unos = CType(detalji.Trosdjel2BindingSource.Current, DataRowView)
+            unos("datum") = New Date(2026, 12, 14)
+            unos("sati") = rad.Sati
+            unos("djelatnik") = rad.Djelatnik
+            unos("opis") = "Idejno rješenje"
+        Next
         detalji.Button1.PerformClick()
 
         detalji.Button5.PerformClick()
         Dim dnevnik = Application.OpenForms.OfType(Of Support.dnevnikradaforma)().Single()
-        Assert.Equal("Ivan Horvat", dnevnik.DB2DataSet.dnevnikradapoidprojekta.Single().Imeiprezime)
+        Assert.Equal({"Ivan Horvat 6", "Marko Marić 3"}, dnevnik.DB2DataSet.dnevnikradapoidprojekta.Select(Function(r) r.Imeiprezime & " " & r.sati))
 
         detalji.Button6.PerformClick()
         Dim pregled = Application.OpenForms.OfType(Of Support.pregledradova)().Single()
@@ -88,7 +92,7 @@ Public Class ProjectFormTests
             pregled.Button1.PerformClick()
             Assert.Equal({"Želite li zaista obrisati označeni zapis?", "Zapis obrisan!"}, odgovor.Texts)
         End Using
-        Assert.Empty(pregled.DB2DataSet.brisanjeradova)
+        Assert.Equal("Marko Marić", pregled.DB2DataSet.brisanjeradova.Single().Imeiprezime)
         Dim projekt As Integer = CInt(Support.My.Settings.ajdiprojekta)
         Assert.Equal(4, New Support.DB2DataSetTableAdapters.djelatnicinaprojektuTableAdapter().brojsatipoprojektuidjelatniku(projekt, ivan))
     End Sub
