@@ -8,6 +8,11 @@ Public Class detaljiprojekta
         Me.PeriodiTableAdapter.Fill(Me.DB2DataSet.Periodi)
         Me.StatusiugovoraTableAdapter.Fill(Me.DB2DataSet.Statusiugovora)
         Me.DjelatniciTableAdapter.Fill(Me.DB2DataSet.Djelatnici)
+        ' Mono's binding does not turn an empty number box into no value: the box fails validation,
+        ' keeps the focus, and cancels the close (Mono validates every box on close).
+        For Each polje As TextBox In {PovrsinaTextBox, VrijednostinvesticijeTextBox, VrijednostugovoraTextBox, IzvedbeniugovorTextBox, GlavniugovorTextBox, IdejniugovorTextBox}
+            AddHandler polje.DataBindings(0).Parse, Sub(s, a) If CStr(a.Value) = "" Then a.Value = DBNull.Value
+        Next
     End Sub
 
     ''' <summary>

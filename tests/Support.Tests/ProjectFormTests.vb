@@ -122,5 +122,8 @@ Public Class ProjectFormTests
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.opcireport)().Single().DB2DataSet.opcireport.Single().Brojprojekta)
         Assert.Equal("Situacija 1", Application.OpenForms.OfType(Of Support.Finsve)().Single().Sit1TextBox.Text)
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form2)().Single().DB2DataSet.Osnovnipodaci.Single().Brojprojekta)
+        ' A close request closes the details, whose number boxes are empty.
+        detalji.Close()
+        Assert.True(detalji.IsDisposed)
     End Sub
 End Class
