@@ -15,6 +15,9 @@ Public Class detaljiprojekta
         Next
     End Sub
 
+    ' The project this window loaded; set into My.Settings.ajdiprojekta before a form is opened.
+    Private projekt As Integer
+
     ''' <summary>
     ''' Loads one project and its rows. The other project forms read the project from
     ''' My.Settings.ajdiprojekta. An ID of 0 finds no project and leaves the form empty.
@@ -29,6 +32,7 @@ Public Class detaljiprojekta
         For i As Integer = 0 To liste.Length - 1
             liste(i).DataMember = relacije(i)
         Next
+        projekt = ID
         My.Settings.ajdiprojekta = CStr(ID)
         Me.OsnovnipodaciTableAdapter.FillByID(Me.DB2DataSet.Osnovnipodaci, ID)
         Me.FINTableAdapter.FillByProjektID(Me.DB2DataSet.FIN, ID)
@@ -64,28 +68,33 @@ Public Class detaljiprojekta
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New Form3
         forma.Show()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New financijskireport
         forma.Show()
-        forma.filterdata(CInt(My.Settings.ajdiprojekta))
+        forma.filterdata(projekt)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New ugovorniizvjestaj
         forma.Show()
-        forma.filterdata(CInt(My.Settings.ajdiprojekta))
+        forma.filterdata(projekt)
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New dnevnikradaforma
         forma.Show()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New pregledradova
         forma.Show()
     End Sub
@@ -94,22 +103,28 @@ Public Class detaljiprojekta
         ' docopis stores the chosen file with its description for this project.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             My.Settings.docpath = OpenFileDialog1.FileName
+            My.Settings.ajdiprojekta = CStr(projekt)
             Dim forma As New docopis
             forma.Show()
         End If
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New opcireport
         forma.Show()
+        forma.OpcireportBindingSource.Position = forma.OpcireportBindingSource.Find("ID", projekt)
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New Finsve
         forma.Show()
+        forma.OsnovnipodaciBindingSource.Position = forma.OsnovnipodaciBindingSource.Find("ID", projekt)
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        My.Settings.ajdiprojekta = CStr(projekt)
         Dim forma As New Form2
         forma.Show()
     End Sub

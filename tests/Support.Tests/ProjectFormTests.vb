@@ -28,15 +28,20 @@ Public Class ProjectFormTests
         Return Application.OpenForms.OfType(Of Support.detaljiprojekta)().Last()
     End Function
 
-    <Fact>
-    Public Sub NewProjectOpensItsDetailsWithOnlyItsRows()
-        Dim detalji = NewProject("P-1")
-        ' Another project with one FIN row, which the details of P-1 must not show.
+    ' A project stored without noviug, so without rows of its own.
+    Private Shared Function OtherProject() As Integer
         Dim ds As New Support.DB2DataSet
         Dim projekti As New Support.DB2DataSetTableAdapters.OsnovnipodaciTableAdapter
         ds.Osnovnipodaci.AddOsnovnipodaciRow(ds.Osnovnipodaci.NewOsnovnipodaciRow())
         projekti.Update(ds.Osnovnipodaci)
-        Dim drugi As Integer = projekti.MAXID()
+        Return projekti.MAXID()
+    End Function
+
+    <Fact>
+    Public Sub NewProjectOpensItsDetailsWithOnlyItsRows()
+        Dim detalji = NewProject("P-1")
+        ' Another project with one FIN row, which the details of P-1 must not show.
+        Dim drugi As Integer = OtherProject()
         Dim fin As New Support.DB2DataSetTableAdapters.FINTableAdapter
         fin.Insert_IDSTRUKA(drugi, 1)
         Dim prvi As Integer = CInt(Support.My.Settings.ajdiprojekta)
@@ -99,6 +104,8 @@ Public Class ProjectFormTests
 
     <Fact>
     Public Sub ProjectButtonsOpenTheProjectsFormsAndStoreADocument()
+        ' Another project, first in the lists of all projects.
+        Dim drugi As Integer = OtherProject()
         Dim detalji = NewProject("P-1")
         Dim projekt As Integer = CInt(Support.My.Settings.ajdiprojekta)
         ' The file that Button7's dialog puts into the settings (the dialog itself needs a user).
@@ -113,15 +120,19 @@ Public Class ProjectFormTests
 
         detalji.DB2DataSet.FIN(0).Sit1 = "Situacija 1"
         detalji.Button1.PerformClick()
+        ' The other project's details, opened after P-1's: P-1's buttons still open P-1.
+        Dim drugiDetalji As New Support.detaljiprojekta
+        drugiDetalji.Show()
+        drugiDetalji.sortdata(drugi)
         For Each gumb In {detalji.Button2, detalji.Button3, detalji.Button4, detalji.Button8, detalji.Button9, detalji.Button10}
             gumb.PerformClick()
         Next
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form3)().Single().DB2DataSet.opciquery.Single().Brojprojekta)
         Assert.Equal(22, Application.OpenForms.OfType(Of Support.financijskireport)().Single().DB2DataSet.reportfinancije.Count)
         Assert.Equal(22, Application.OpenForms.OfType(Of Support.ugovorniizvjestaj)().Single().DB2DataSet.reportugovor.Count)
-        Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.opcireport)().Single().DB2DataSet.opcireport.Single().Brojprojekta)
+        Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.opcireport)().Single().BrojprojektaTextBox.Text)
         Assert.Equal("Situacija 1", Application.OpenForms.OfType(Of Support.Finsve)().Single().Sit1TextBox.Text)
-        Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form2)().Single().DB2DataSet.Osnovnipodaci.Single().Brojprojekta)
+        Assert.Equal(2, Application.OpenForms.OfType(Of Support.Form2)().Single().DB2DataSet.Osnovnipodaci.Count)
         ' A close request closes the details, whose number boxes are empty.
         detalji.Close()
         Assert.True(detalji.IsDisposed)
