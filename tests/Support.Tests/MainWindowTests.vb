@@ -233,7 +233,10 @@ Public Class MainWindowTests
         Dim korisnici As New Support.korisniciprograma
         korisnici.Show()
         Assert.Equal("korisnik", korisnici.KorisniciDataGridView.Rows(0).Cells(1).Value)
-        korisnici.DB2DataSet.korisnici(0).password = "tajna"
+        ' The password typed into its cell and saved while the cell is still in edit.
+        korisnici.KorisniciDataGridView.CurrentCell = korisnici.KorisniciDataGridView.Rows(0).Cells(2)
+        korisnici.KorisniciDataGridView.BeginEdit(True)
+        korisnici.KorisniciDataGridView.EditingControl.Text = "tajna"
         korisnici.KorisniciBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("tajna", New korisniciTableAdapter().login("korisnik"))
     End Sub
