@@ -217,8 +217,10 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AdminCodeShowsAdminPanelsAndClosingAsksFirst()
         Dim glavna = OpenMain()
-        Assert.False(glavna.Panel1.Visible AndAlso glavna.Panel13.Visible AndAlso glavna.TextBox1.Text = "123ps3")
+        ' The settings view hides Panel13; a wrong code shows nothing.
+        Click(glavna.PictureBox8)
         glavna.TextBox1.Text = "123ps"
+        Assert.False(glavna.Panel13.Visible)
         glavna.TextBox1.Text = "123ps3"
         Assert.True(glavna.Panel1.Visible AndAlso glavna.Panel13.Visible)
         Using odgovor As New Dialogs(DialogResult.No)
