@@ -239,8 +239,10 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AdminCodeShowsAdminPanelsAndClosingAsksFirst()
         Dim glavna = OpenMain()
-        Assert.False(glavna.Panel1.Visible AndAlso glavna.Panel13.Visible AndAlso glavna.TextBox1.Text = "123ps3")
+        ' The settings view hides Panel13; a wrong code shows nothing.
+        Click(glavna.PictureBox8)
         glavna.TextBox1.Text = "123ps"
+        Assert.False(glavna.Panel13.Visible)
         glavna.TextBox1.Text = "123ps3"
         Assert.True(glavna.Panel1.Visible AndAlso glavna.Panel13.Visible)
         Using odgovor As New Dialogs(DialogResult.No)
@@ -255,7 +257,10 @@ Public Class MainWindowTests
         Dim korisnici As New Support.korisniciprograma
         korisnici.Show()
         Assert.Equal("korisnik", korisnici.KorisniciDataGridView.Rows(0).Cells(1).Value)
-        korisnici.DB2DataSet.korisnici(0).password = "tajna"
+        ' The password typed into its cell and saved while the cell is still in edit.
+        korisnici.KorisniciDataGridView.CurrentCell = korisnici.KorisniciDataGridView.Rows(0).Cells(2)
+        korisnici.KorisniciDataGridView.BeginEdit(True)
+        korisnici.KorisniciDataGridView.EditingControl.Text = "tajna"
         korisnici.KorisniciBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("tajna", New korisniciTableAdapter().login("korisnik"))
     End Sub
