@@ -2,9 +2,9 @@ Public Class korisniciprograma
 
     Private Sub KorisniciBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KorisniciBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the grid's unfinished edit to DB2DataSet, so UpdateAll saves
-        ' it too (Mono's Validate leaves the cell in edit: the grid's EndEdit ends it).
+        ' it too.
         Me.Validate()
-        Me.KorisniciDataGridView.EndEdit()
+        Me.KorisniciDataGridView.EndEdit() ' Mono's Validate leaves the grid's cell in edit
         Me.KorisniciBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DB2DataSet)
 
