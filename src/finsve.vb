@@ -14,6 +14,10 @@ Public Class Finsve
         Me.OsnovnipodaciTableAdapter.Fill(Me.DB2DataSet.Osnovnipodaci)
         ' Mono drops the relation that InitializeComponent names before its source: join it again.
         Me.FINBindingSource.DataMember = "Osnovnipodaci_FIN"
+        ' As in detaljiprojekta: Mono's binding fails an empty number box, and that cancels the close.
+        For Each polje As Control In {NazivComboBox, Iznos1TextBox, Iznos2TextBox, Iznos3TextBox}
+            AddHandler polje.DataBindings(0).Parse, Sub(s, a) If CStr(a.Value) = "" Then a.Value = DBNull.Value
+        Next
 
     End Sub
 End Class

@@ -133,8 +133,11 @@ Public Class ProjectFormTests
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.opcireport)().Single().BrojprojektaTextBox.Text)
         Assert.Equal("Situacija 1", Application.OpenForms.OfType(Of Support.Finsve)().Single().Sit1TextBox.Text)
         Assert.Equal(2, Application.OpenForms.OfType(Of Support.Form2)().Single().DB2DataSet.Osnovnipodaci.Count)
-        ' A close request closes the details, whose number boxes are empty.
-        detalji.Close()
-        Assert.True(detalji.IsDisposed)
+        ' A close request closes the details, Opći report and Financije - sve, whose number boxes are empty.
+        Dim forme As Form() = {detalji, Application.OpenForms.OfType(Of Support.opcireport)().Single(), Application.OpenForms.OfType(Of Support.Finsve)().Single()}
+        For Each forma In forme
+            forma.Close()
+        Next
+        Assert.All(forme, Sub(forma) Assert.True(forma.IsDisposed))
     End Sub
 End Class
