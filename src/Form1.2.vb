@@ -50,7 +50,14 @@ Partial Class Form1
         Me.KontaktosobeDataGridView.DataSource = Nothing
         Me.KontaktosobeBindingSource.DataMember = "Partneri_kontaktosobe"
         Me.KontaktosobeDataGridView.DataSource = Me.KontaktosobeBindingSource
-        AddHandler Me.KontaktosobeBindingSource.CurrencyManager.MetaDataChanged, Sub() Me.KontaktosobeBindingSource.CurrencyManager.Refresh()
+        ' Mono's grid also keeps the columns that it found in the first list, none when there was no
+        ' partner at the start: it is bound to each new list again.
+        AddHandler Me.KontaktosobeBindingSource.CurrencyManager.MetaDataChanged,
+            Sub()
+                Me.KontaktosobeBindingSource.CurrencyManager.Refresh()
+                Me.KontaktosobeDataGridView.DataSource = Nothing
+                Me.KontaktosobeDataGridView.DataSource = Me.KontaktosobeBindingSource
+            End Sub
         ' Docking is set before the panels are hidden and Panel2 is shown, so the first visible
         ' panel already fills the form.
         definiranjevelicineglavnihpanela()

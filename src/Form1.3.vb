@@ -167,6 +167,12 @@ Partial Public Class Form1
         Me.BeginInvoke(New MethodInvoker(AddressOf DopustiNoviRedKontakata))
     End Sub
 
+    ' Mono leaves the window without focus when a confirmation closes or a cell's editor is hidden:
+    ' a click gives the grid the focus, so that what is typed next reaches the cell.
+    Private Sub KontaktosobeDataGridView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles KontaktosobeDataGridView.MouseDown
+        Me.KontaktosobeDataGridView.Focus()
+    End Sub
+
     ' The grid's new row again, once the grid is done with the row that it entered.
     Private Sub DopustiNoviRedKontakata()
         Me.KontaktosobeBindingSource.RaiseListChangedEvents = False
@@ -179,6 +185,7 @@ Partial Public Class Form1
     Private Sub PictureBox30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
         ' Both pending edits are committed first. Partners are then written before contacts.
         Me.PartneriBindingSource.EndEdit()
+        Me.KontaktosobeDataGridView.EndEdit() ' a cell still in edit too: the picture buttons take no focus
         Me.KontaktosobeBindingSource.EndEdit()
         ' A contact that the grid's new row added and that was left empty is not stored.
         For Each prazan As DataRow In Me.DB2DataSet.kontaktosobe.Select("Imeiprezime IS NULL AND Tel IS NULL AND Mob IS NULL AND Fax IS NULL AND Napomena IS NULL AND Zaduzenje IS NULL AND Adresa IS NULL", "", DataViewRowState.Added)

@@ -116,26 +116,28 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub PartnerIsAddedAndSavedWithItsContact()
-        ' Gradnja with a contact and Projekt without any, then a partner added in the view.
+        ' No partner at the start; Gradnja with a contact and Projekt without any stored then, and a
+        ' partner added in the view.
+        Dim glavna = OpenMain()
         Dim ds As New Support.DB2DataSet
         ds.Partneri.AddPartneriRow("Gradnja d.o.o.", Nothing, "Zagreb", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         ds.Partneri.AddPartneriRow("Projekt d.d.", Nothing, "Split", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Call New PartneriTableAdapter().Update(ds.Partneri)
         ds.kontaktosobe.AddkontaktosobeRow(ds.Partneri(0), "Ivo Ivić", Nothing, Nothing, Nothing, Nothing, Nothing, "Ilica 1")
         Call New kontaktosobeTableAdapter().Update(ds.kontaktosobe)
-        Dim glavna = OpenMain()
         Click(glavna.PictureBox7)
         Click(glavna.PictureBox26)
         glavna.NazivTextBox.Text = "Zidar d.o.o."
         glavna.NazivTextBox.DataBindings(0).WriteValue()
         Click(glavna.PictureBox30)
         Application.DoEvents()
-        ' A contact typed into the grid's new row of the saved partner.
+        ' A contact typed into the grid's new row of the saved partner, saved with its cell in edit.
         Dim kontakti = glavna.KontaktosobeDataGridView
         kontakti.CurrentCell = kontakti(2, kontakti.NewRowIndex)
         kontakti.BeginEdit(True)
         kontakti.EditingControl.Text = "Ana Anić"
-        kontakti.EndEdit()
+        Assert.Equal(CType(glavna.PartneriBindingSource.Current, DataRowView)("ID"), kontakti(1, 0).Value)
+        Click(glavna.PictureBox30)
         Application.DoEvents()
         ' The new row entered again and left empty adds nothing.
         kontakti.CurrentCell = kontakti(2, kontakti.NewRowIndex)
