@@ -350,8 +350,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The handler wired to Label10. With no row selected, brojid stays Nothing and filterdata
-    ''' receives Nothing.
+    ''' The handler wired to Label10. With no row selected, a message is shown and Form4 is not
+    ''' opened.
     ''' </summary>
     Private Sub Label10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
         Dim brojid As String
@@ -360,7 +360,8 @@ Partial Public Class Form1
         Try
             brojid = PartneriDataGridView.SelectedRows(0).Cells(1).Value.ToString()
         Catch ex As Exception
-
+            MsgBox("Niste izabrali nijednog partnera. Molimo izaberite partnera sa popisa.")
+            Exit Sub
         End Try
 
         Dim forma4 As New Form4

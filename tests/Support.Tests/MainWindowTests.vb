@@ -164,6 +164,12 @@ Public Class MainWindowTests
         Seed()
         Dim glavna = OpenMain()
         Click(glavna.PictureBox7)
+        glavna.PartneriDataGridView.ClearSelection()
+        Using odgovor As New Dialogs(DialogResult.OK)
+            Click(glavna.Label10)
+            Assert.Equal({"Niste izabrali nijednog partnera. Molimo izaberite partnera sa popisa."}, odgovor.Texts)
+        End Using
+        Assert.Empty(Application.OpenForms.OfType(Of Support.Form4)())
         glavna.PartneriDataGridView.Rows(0).Selected = True
         Click(glavna.Label10)
         Assert.Equal("P-1", Application.OpenForms.OfType(Of Support.Form4)().Single().DB2DataSet.finreportpartner.Single().Brojprojekta)
