@@ -50,11 +50,12 @@ Public Class Form6
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Dim idpr As Integer
         Try
-            ' Cells(3) is the hidden ProjektID column. With no row selected the error is swallowed
-            ' and idpr stays 0, which is still passed on.
+            ' Cells(3) is the hidden ProjektID column. With no row selected a message is shown
+            ' and the details form is not opened.
             idpr = FinreportpartnerDataGridView.SelectedRows(0).Cells(3).Value
         Catch ex As Exception
-
+            MsgBox("Niste izabrali nijedan projekt. Molimo izaberite projekt sa popisa.")
+            Exit Sub
         End Try
 
         Dim form As New detaljiprojekta
@@ -67,9 +68,12 @@ Public Class Form6
 
         Dim partner As String
         Try
-            ' Cells(0) is the partner name column. With no row selected, partner stays Nothing.
+            ' Cells(0) is the partner name column. With no row selected a message is shown and
+            ' Form5 is not opened.
             partner = FinreportpartnerDataGridView.SelectedRows(0).Cells(0).Value
         Catch ex As Exception
+            MsgBox("Niste izabrali nijedan projekt. Molimo izaberite projekt sa popisa.")
+            Exit Sub
         End Try
 
         Dim form5 As New Form5
